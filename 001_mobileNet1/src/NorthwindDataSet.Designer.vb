@@ -1,3 +1,6 @@
+Option Strict Off
+Option Explicit On
+
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -275,7 +278,7 @@ Public Class NorthwindDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CategoriesRow
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CategoriesRow
             Get
                 Return CType(Me.Rows(index),CategoriesRow)
             End Get
@@ -295,7 +298,7 @@ Public Class NorthwindDataSet
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddCategoriesRow(ByVal Category_Name As String, ByVal Description As String, ByVal Picture As Byte()) As CategoriesRow
+        Public Overloads Function AddCategoriesRow(ByVal Category_Name As String, ByVal Description As String, ByVal Picture() As Byte) As CategoriesRow
             Dim rowCategoriesRow As CategoriesRow = CType(Me.NewRow,CategoriesRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, Category_Name, Description, Picture}
             rowCategoriesRow.ItemArray = columnValuesArray
@@ -370,25 +373,33 @@ Public Class NorthwindDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            RaiseEvent CategoriesRowChanged(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            If (Not (Me.CategoriesRowChangedEvent) Is Nothing) Then
+                RaiseEvent CategoriesRowChanged(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            RaiseEvent CategoriesRowChanging(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            If (Not (Me.CategoriesRowChangingEvent) Is Nothing) Then
+                RaiseEvent CategoriesRowChanging(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            RaiseEvent CategoriesRowDeleted(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            If (Not (Me.CategoriesRowDeletedEvent) Is Nothing) Then
+                RaiseEvent CategoriesRowDeleted(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            RaiseEvent CategoriesRowDeleting(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            If (Not (Me.CategoriesRowDeletingEvent) Is Nothing) Then
+                RaiseEvent CategoriesRowDeleting(Me, New CategoriesRowChangeEvent(CType(e.Row,CategoriesRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
